@@ -1,0 +1,4 @@
+Partial Class FormMaterial
+    Inherits System.Windows.Forms.Form
+
+End Class
