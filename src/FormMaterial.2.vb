@@ -380,7 +380,14 @@ Partial Public Class FormMaterial
                 TextBoxEngCutSpeed.Text = s.Remove(0, 13)
 
             ElseIf s.StartsWith("EngCut_DefaultSpeed=") Then
-                CBEngCutDefaultSpeed.Text = s.Remove(0, 20)
+                If s.Contains("1") Or s.Contains("Yes") Then
+                    CBEngCutDefaultSpeed.Checked = True
+                ElseIf s.Contains("No") Or s.Contains("2") Then
+                    CBEngCutDefaultSpeed.Checked = False
+                Else
+                    MsgBox("Error while parsing the Parameters.  The item EngCut_DefaultSpeed was found, but did not have a viable property." & vbCrLf & s)
+                End If
+
             ElseIf s.StartsWith("EngCut_Pmin1=") Then
                 TextBoxEngCutPmin1.Text = s.Remove(0, 13)
             ElseIf s.StartsWith("EngCut_Pmax1=") Then

@@ -25,6 +25,7 @@ Public Class RDWorksLibraryModMainForm
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
         SaveToolStripMenuItem.Enabled = True
         ListBoxMaterials.Items.Clear()
+        TextBoxLibraryDescriptor.Text = ""
         With OpenFileDialogBox
             .FileName = "Param.lib"
             .Title = "Open a Parameter Library..."
@@ -212,12 +213,12 @@ Public Class RDWorksLibraryModMainForm
             Dim OurControl As TextBox
             Try
                 objReader = New System.IO.StreamReader(OpenFileDialogBox.FileName)
-                FileOpened = OpenFileDialogBox.FileName
                 strLine = Nothing
                 lngLineCount = 0
                 index = -1
 
                 index = ListBoxMaterials.Items.Count - 1
+                Dim firstImported As Integer = ListBoxMaterials.Items.Count
 
                 Do While objReader.Peek() <> -1
                     ' Get Line Data 
@@ -263,7 +264,7 @@ Public Class RDWorksLibraryModMainForm
                         ListBoxMaterials.SetSelected(index, True)
                         Application.DoEvents()
                     Else
-                        If index < 0 And strLine.Length > 0 Then
+                        If index < firstImported And strLine.Length > 0 Then
                             TextBoxLibraryDescriptor.AppendText(strLine & vbCrLf)
                         ElseIf strLine.StartsWith("Notes=") = True Or strLine.StartsWith("notes=") = True Then
                             arrTextBoxNotes(index).AppendText(strLine.Substring(6) & vbCrLf)
