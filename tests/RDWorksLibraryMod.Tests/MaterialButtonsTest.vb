@@ -43,6 +43,15 @@ Public Class MaterialButtonsTest
     End Sub
 
     <Fact>
+    Public Sub AddMaterialToAnEmptyLibraryStartsFromNothing()
+        Main.NewToolStripMenuItem.PerformClick()
+        Dim shown = Show(Main.ButtonAddMaterial, Rename("Cork"))
+        Assert.Equal({"NewMaterial", "Notes", ""}, shown)
+        Assert.Equal({"Cork"}, Materials)
+        Assert.Equal("Notes", Notes)
+    End Sub
+
+    <Fact>
     Public Sub CopyMaterialStartsFromTheSelectedMaterial()
         Main.ListBoxMaterials.SelectedIndex = 1
         Dim shown = Show(Main.ButtonCopy, Rename("Oak"))
