@@ -6,10 +6,7 @@ Namespace Global.System.Deployment.Application
 
     Public NotInheritable Class ApplicationDeployment
 
-        Private ReadOnly version As Version
-
-        Private Sub New(ByVal version As Version)
-            Me.version = version
+        Private Sub New()
         End Sub
 
         ''' <summary>False: this program never runs from a ClickOnce deployment.</summary>
@@ -27,9 +24,5 @@ Namespace Global.System.Deployment.Application
         End Property
 
         Public ReadOnly Property CurrentVersion() As Version
-            Get
-                Return version
-            End Get
-        End Property
     End Class
 End Namespace
