@@ -50,23 +50,23 @@ Public Class MaterialDialogTest
 
     <Fact>
     Public Sub TheDialogShowsParametersAsControlsAndUpdateRebuildsThemWhileCancelKeepsTheMaterial()
-        Dim speed As String = Nothing, through As Boolean, cutGroup As GroupBox = Nothing, scanGroup As GroupBox = Nothing
+        Dim speed As String = Nothing, through As Boolean, cutInFront As Boolean, scanInFront As Boolean
         Dim lines As String() = Nothing
         Edit({"COM_Speed=20", "COM_WorkType=Cut", "Cut_ThroughMode=1"},
              Sub(f)
                  speed = f.TextBoxComSpeed.Text
                  through = f.CBCutThroughMode.Checked
-                 cutGroup = If(InFront(f) Is f.GBCutParam, f.GBCutParam, Nothing)
+                 cutInFront = InFront(f) Is f.GBCutParam
                  f.CBComWorkType.SelectedIndex = 0
-                 scanGroup = If(InFront(f) Is f.GBScanParam, f.GBScanParam, Nothing)
+                 scanInFront = InFront(f) Is f.GBScanParam
                  f.TextBoxComSpeed.Text = "25"
                  lines = Rebuilt(f)
                  f.ButtonMaterialCancel.PerformClick()
              End Sub)
         Assert.Equal("20", speed)
         Assert.True(through)
-        Assert.NotNull(cutGroup)
-        Assert.NotNull(scanGroup)
+        Assert.True(cutInFront)
+        Assert.True(scanInFront)
         Assert.Contains("COM_Speed=25", lines)
         Assert.Contains("COM_WorkType=Scan", lines)
         Assert.DoesNotContain("Cut_ThroughMode=1", lines)
