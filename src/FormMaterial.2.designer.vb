@@ -1792,7 +1792,7 @@ Partial Class FormMaterial
         Me.CBComEnZUp.Name = "CBComEnZUp"
         Me.CBComEnZUp.Size = New System.Drawing.Size(112, 17)
         Me.CBComEnZUp.TabIndex = 94
-        Me.CBComEnZUp.Text = "Enable Pen Down"
+        Me.CBComEnZUp.Text = "Enable Pen Up"
         Me.CBComEnZUp.UseVisualStyleBackColor = True
         '
         'TextBoxComDotInterval

@@ -26,15 +26,13 @@ Partial Public Class FormMaterial
             materialLoop = RDWorksLibraryModMainForm.ListBoxMaterials.Items(materialCounter)
 
             ' Equals is case-sensitive, so names differing only in case do not count as
-            ' duplicates.
-            If materialLoop.Equals(TextBoxMaterial.Text) Then
+            ' duplicates. While editing, the material's own entry is not one.
+            If materialLoop.Equals(TextBoxMaterial.Text) And Not (RDWorksLibraryModMainForm.EditingMaterial And materialCounter = RDWorksLibraryModMainForm.ListBoxMaterials.SelectedIndex) Then
                 matExists = True
             End If
         Next
 
-        ' While editing an existing material its own name is already in the list, so a match
-        ' blocks saving only for a new material.
-        If matExists = True And RDWorksLibraryModMainForm.EditingMaterial = False Then
+        If matExists = True Then
             MsgBox("A material with the same name already exists.  Please rename the material.")
         Else
             ' Yes tells the caller to save. Hide keeps the form's values readable.

@@ -121,7 +121,7 @@ Public Class RDWorksLibraryModMainForm
             Strings_Version1 = My.Application.Info.Version.ToString
         End If
         Strings_Version1 = My.Application.Info.Version.ToString
-        MessageBox.Show("RDWorks Material Library Modifier:" & vbCrLf & "    Written by: Jane Doe" & vbCrLf & "    Company: www.sampleengraving.example, (555)-010-0199" & vbCrLf & "                                     jane@sampleengraving.example" & vbCrLf & "    Beta Version: 0.1.1.16" & vbCrLf & "    FREE for distribution under General Public License for non-Profit use.", "About This Software:")
+        MessageBox.Show("RDWorks Material Library Modifier:" & vbCrLf & "    Written by: Jane Doe" & vbCrLf & "    Company: www.sampleengraving.example, (555)-010-0199" & vbCrLf & "                                     jane@sampleengraving.example" & vbCrLf & "    Beta Version: " & Strings_Version1 & vbCrLf & "    FREE for distribution under General Public License for non-Profit use.", "About This Software:")
     End Sub
 
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
@@ -150,7 +150,7 @@ Public Class RDWorksLibraryModMainForm
 
                         ListBoxMaterials.SetSelected(index, True)
                         objWriter.Write("[" & ListBoxMaterials.Text & "]" & vbCrLf)
-                        objWriter.Write("Note=" & arrTextBoxNotes(index).Text & vbCrLf)
+                        objWriter.Write("Note=" & arrTextBoxNotes(index).Text.TrimEnd(ControlChars.Cr, ControlChars.Lf).Replace(vbLf, vbLf & "Note=") & vbCrLf)
                         objWriter.Write(arrTextBoxParameters(index).Text & vbCrLf)
                     Next
 
@@ -179,14 +179,14 @@ Public Class RDWorksLibraryModMainForm
 
                     ListBoxMaterials.SetSelected(index, True)
                     objWriter.Write("[" & ListBoxMaterials.Text & "]" & vbCrLf)
-                    objWriter.Write("Note=" & arrTextBoxNotes(index).Text & vbCrLf)
+                    objWriter.Write("Note=" & arrTextBoxNotes(index).Text.TrimEnd(ControlChars.Cr, ControlChars.Lf).Replace(vbLf, vbLf & "Note=") & vbCrLf)
                     objWriter.Write(arrTextBoxParameters(index).Text & vbCrLf)
                 Next
 
                 Application.DoEvents()
 
                 objWriter.Close()
-                Me.Text = "RDWorks Material Library Modifier: " & OpenFileDialogBox.SafeFileName
+                Me.Text = "RDWorks Material Library Modifier: " & System.IO.Path.GetFileName(FileOpened)
 
             Catch ex As Exception
                 MsgBox("The file specified could not be opened." & vbCrLf & "Error message:" & vbCrLf & vbCrLf & ex.Message, , "File Could Not Be Opened!")
@@ -332,7 +332,7 @@ Public Class RDWorksLibraryModMainForm
 
                     ListBoxMaterials.SetSelected(index, True)
                     objWriter.Write("[" & ListBoxMaterials.Text & "]" & vbCrLf)
-                    objWriter.Write("Note=" & arrTextBoxNotes(index).Text & vbCrLf)
+                    objWriter.Write("Note=" & arrTextBoxNotes(index).Text.TrimEnd(ControlChars.Cr, ControlChars.Lf).Replace(vbLf, vbLf & "Note=") & vbCrLf)
                     objWriter.Write(arrTextBoxParameters(index).Text & vbCrLf)
                 Next
 

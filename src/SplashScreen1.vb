@@ -24,8 +24,8 @@ Public NotInheritable Class SplashScreen1
             ver = My.Application.Info.Version.ToString()
         End If
 
-        ' This fixed text replaces the designer's "{0}.{1:00}" template, whatever ver holds.
-        Version.Text = "Beta Version: 0.1.1.16"
+        ' This text replaces the designer's "{0}.{1:00}" template.
+        Version.Text = "Beta Version: " & ver
     End Sub
 
     Dim ver As String
@@ -53,7 +53,8 @@ Public NotInheritable Class SplashScreen1
 
     Private Sub MainLayoutPanel_Paint(sender As Object, e As PaintEventArgs) Handles MainLayoutPanel.Paint
 
-        My.Application.MinimumSplashScreenDisplayTime = 5000
+        ' A click has lowered the minimum to 100 ms; a repaint must not raise it again.
+        If My.Application.MinimumSplashScreenDisplayTime > 100 Then My.Application.MinimumSplashScreenDisplayTime = 5000
 
     End Sub
 

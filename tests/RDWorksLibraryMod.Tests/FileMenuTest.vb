@@ -27,13 +27,13 @@ Public Class FileMenuTest
         Assert.Equal("COM_Speed=20" & vbCrLf & "COM_WorkType=Cut" & vbCrLf, Parameters)
     End Sub
 
-    ''' <summary>What Save and Save As write for the library of Simple().</summary>
+    ''' <summary>What Save and Save As write for the library of Simple(): each note line keeps its Note=.</summary>
     Private Const Written As String = "Simple library" & vbCrLf &
-        "[Acrylic]" & vbCrLf & "Note=Clear" & vbCrLf & vbCrLf & "COM_Speed=20" & vbCrLf & vbCrLf &
-        "[Wood]" & vbCrLf & "Note=Birch" & vbCrLf & vbCrLf & "COM_Speed=300" & vbCrLf & vbCrLf
+        "[Acrylic]" & vbCrLf & "Note=Clear" & vbCrLf & "Note=Cast" & vbCrLf & "COM_Speed=20" & vbCrLf & vbCrLf &
+        "[Wood]" & vbCrLf & "Note=Birch" & vbCrLf & "COM_Speed=300" & vbCrLf & vbCrLf
 
     Private Function Simple(Optional name As String = "simple.lib") As String
-        Return Library(name, "Simple library", "[Acrylic]", "Note=Clear", "COM_Speed=20", "[Wood]", "Note=Birch", "COM_Speed=300")
+        Return Library(name, "Simple library", "[Acrylic]", "Note=Clear", "Notes=Cast", "COM_Speed=20", "[Wood]", "Note=Birch", "COM_Speed=300")
     End Function
 
     <Fact>

@@ -80,10 +80,12 @@ Public Class MaterialButtonsTest
     End Sub
 
     <Fact>
-    Public Sub ANewMaterialWithAListedNameIsRefused()
-        Show(Main.ButtonAddMaterial, Rename("Wood"), Dialogs.MessageBox, Material(Sub(f) f.ButtonMaterialCancel.PerformClick()))
-        Assert.Equal({"RDWorksLibraryMod: A material with the same name already exists.  Please rename the material."}, messages)
-        Assert.Equal({"Acrylic", "Wood", "Glass"}, Materials)
+    Public Sub ANewOrEditedMaterialWithAnotherListedNameIsRefused()
+        For Each button In {Main.ButtonAddMaterial, Main.ButtonEditMaterial}
+            Show(button, Rename("Wood"), Dialogs.MessageBox, Material(Sub(f) f.ButtonMaterialCancel.PerformClick()))
+            Assert.Equal({"RDWorksLibraryMod: A material with the same name already exists.  Please rename the material."}, messages)
+            Assert.Equal({"Acrylic", "Wood", "Glass"}, Materials)
+        Next
     End Sub
 
     <Fact>
