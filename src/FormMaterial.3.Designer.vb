@@ -1,4 +1,0 @@
-Partial Class FormMaterial
-    Inherits System.Windows.Forms.Form
-
-End Class
