@@ -557,9 +557,9 @@ Public Class RDWorksLibraryModMainForm
         If ListBoxMaterials.Items.Count > 0 Then
             index = ListBoxMaterials.SelectedIndex
             ListBoxMaterials.Items.Remove(ListBoxMaterials.SelectedItem)
-            For balh = index To ListBoxMaterials.Items.Count - 1
-                arrTextBoxNotes(balh).Text = arrTextBoxNotes(balh + 1).Text
-                arrTextBoxParameters(balh).Text = arrTextBoxParameters(balh + 1).Text
+            For itemIndex = index To ListBoxMaterials.Items.Count - 1
+                arrTextBoxNotes(itemIndex).Text = arrTextBoxNotes(itemIndex + 1).Text
+                arrTextBoxParameters(itemIndex).Text = arrTextBoxParameters(itemIndex + 1).Text
             Next
             If ListBoxMaterials.Items.Count > 0 Then
                 ListBoxMaterials.SetSelected(0, True)
