@@ -3,11 +3,11 @@ Option Explicit On
 Partial Public Class FormMaterial
     Inherits System.Windows.Forms.Form
 
+    Private MAT_MaterialName As String
     ''' <summary>
     ''' Holds the last text built by BuildMaterialParameterText, the same string shown in
     ''' TextBoxParameters.
     ''' </summary>
-    Private MAT_MaterialName As String
     Private MAT_MaterialParameters As String
 
     Private Sub FormMaterial_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
