@@ -556,7 +556,7 @@ Public Class RDWorksLibraryModMainForm
         Static LastItem As Integer = 0
         If ListBoxMaterials.Items.Count > 0 Then
             index = ListBoxMaterials.SelectedIndex
-            ListBoxMaterials.Items.Remove(ListBoxMaterials.SelectedItem)
+            ListBoxMaterials.Items.RemoveAt(index)
             For itemIndex = index To ListBoxMaterials.Items.Count - 1
                 arrTextBoxNotes(itemIndex).Text = arrTextBoxNotes(itemIndex + 1).Text
                 arrTextBoxParameters(itemIndex).Text = arrTextBoxParameters(itemIndex + 1).Text

@@ -99,5 +99,13 @@ Public Class MaterialButtonsTest
         Assert.Equal({"Glass"}, Materials)
         Assert.Equal("Etch" & vbCrLf, Notes)
         Assert.Equal("COM_Speed=50" & vbCrLf, Parameters)
+        Open(Library("a.lib", "Library A", "[Birch 3mm]", "Note=Birch from A", "[Acrylic Engrave]", "Note=Acrylic from A"))
+        Click(Main.ImportToolStripMenuItem, Dialogs.Choose(Library("c.lib", "Library C", "[Birch 3mm]", "Note=Birch from C")))
+        Main.ListBoxMaterials.SelectedIndex = 2
+        Main.ButtonDelMaterial.PerformClick()
+        Assert.Equal({"Birch 3mm", "Acrylic Engrave"}, Materials)
+        Assert.Equal("Birch from A" & vbCrLf, Notes)
+        Main.ListBoxMaterials.SelectedIndex = 1
+        Assert.Equal("Acrylic from A" & vbCrLf, Notes)
     End Sub
 End Class
